@@ -1,0 +1,979 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+Namespace FServicesPROD
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Partial Public Class AeSFndCUdfTypeAttributes
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        ''' <summary>
+        ''' Every field starts as Nothing and stays that way until set. XmlSerializer writes no
+        ''' element for a Nothing member, so only the values that were assigned, or that arrived in
+        ''' the XML, take part in a round trip. Because the class is marked as an anonymous type, it
+        ''' has no named schema type of its own and appears only nested inside its parent element.
+        ''' </summary>
+        Private fundingCodeField As AttributeType
+        
+        ''' <summary>
+        ''' custom001 to custom060 are sixty slots handled identically. Each has its own field,
+        ''' property and change-notification name. Adding, removing or renaming one means changing
+        ''' all three together, or the XML element name and the notified name drift apart.
+        ''' </summary>
+        Private custom001Field As AttributeType
+        
+        Private custom002Field As AttributeType
+        
+        Private custom003Field As AttributeType
+        
+        Private custom004Field As AttributeType
+        
+        Private custom005Field As AttributeType
+        
+        Private custom006Field As AttributeType
+        
+        Private custom007Field As AttributeType
+        
+        Private custom008Field As AttributeType
+        
+        Private custom009Field As AttributeType
+        
+        Private custom010Field As AttributeType
+        
+        Private custom011Field As AttributeType
+        
+        Private custom012Field As AttributeType
+        
+        Private custom013Field As AttributeType
+        
+        Private custom014Field As AttributeType
+        
+        Private custom015Field As AttributeType
+        
+        Private custom016Field As AttributeType
+        
+        Private custom017Field As AttributeType
+        
+        Private custom018Field As AttributeType
+        
+        Private custom019Field As AttributeType
+        
+        Private custom020Field As AttributeType
+        
+        Private custom021Field As AttributeType
+        
+        Private custom022Field As AttributeType
+        
+        Private custom023Field As AttributeType
+        
+        Private custom024Field As AttributeType
+        
+        Private custom025Field As AttributeType
+        
+        Private custom026Field As AttributeType
+        
+        Private custom027Field As AttributeType
+        
+        Private custom028Field As AttributeType
+        
+        Private custom029Field As AttributeType
+        
+        Private custom030Field As AttributeType
+        
+        Private custom031Field As AttributeType
+        
+        Private custom032Field As AttributeType
+        
+        Private custom033Field As AttributeType
+        
+        Private custom034Field As AttributeType
+        
+        Private custom035Field As AttributeType
+        
+        Private custom036Field As AttributeType
+        
+        Private custom037Field As AttributeType
+        
+        Private custom038Field As AttributeType
+        
+        Private custom039Field As AttributeType
+        
+        Private custom040Field As AttributeType
+        
+        Private custom041Field As AttributeType
+        
+        Private custom042Field As AttributeType
+        
+        Private custom043Field As AttributeType
+        
+        Private custom044Field As AttributeType
+        
+        Private custom045Field As AttributeType
+        
+        Private custom046Field As AttributeType
+        
+        Private custom047Field As AttributeType
+        
+        Private custom048Field As AttributeType
+        
+        Private custom049Field As AttributeType
+        
+        Private custom050Field As AttributeType
+        
+        Private custom051Field As AttributeType
+        
+        Private custom052Field As AttributeType
+        
+        Private custom053Field As AttributeType
+        
+        Private custom054Field As AttributeType
+        
+        Private custom055Field As AttributeType
+        
+        Private custom056Field As AttributeType
+        
+        Private custom057Field As AttributeType
+        
+        Private custom058Field As AttributeType
+        
+        Private custom059Field As AttributeType
+        
+        Private custom060Field As AttributeType
+        
+        Private editDateField As AttributeType
+        
+        Private editClerkField As AttributeType
+        
+        '''<remarks/>
+        Public Property fundingCode() As AttributeType
+            Get
+                Return Me.fundingCodeField
+            End Get
+            Set
+                ' The field is stored before the event is raised, so a handler that reads the
+                ' property back sees the new value.
+                Me.fundingCodeField = value
+                ' This string must stay equal to the property's name, because listeners match
+                ' changes by name. If the property is renamed and this text is not, bound
+                ' listeners stop updating. Every assignment raises the event, even when the new
+                ' value equals the old one or is Nothing.
+                Me.RaisePropertyChanged("fundingCode")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom001() As AttributeType
+            Get
+                Return Me.custom001Field
+            End Get
+            Set
+                Me.custom001Field = value
+                Me.RaisePropertyChanged("custom001")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom002() As AttributeType
+            Get
+                Return Me.custom002Field
+            End Get
+            Set
+                Me.custom002Field = value
+                Me.RaisePropertyChanged("custom002")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom003() As AttributeType
+            Get
+                Return Me.custom003Field
+            End Get
+            Set
+                Me.custom003Field = value
+                Me.RaisePropertyChanged("custom003")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom004() As AttributeType
+            Get
+                Return Me.custom004Field
+            End Get
+            Set
+                Me.custom004Field = value
+                Me.RaisePropertyChanged("custom004")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom005() As AttributeType
+            Get
+                Return Me.custom005Field
+            End Get
+            Set
+                Me.custom005Field = value
+                Me.RaisePropertyChanged("custom005")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom006() As AttributeType
+            Get
+                Return Me.custom006Field
+            End Get
+            Set
+                Me.custom006Field = value
+                Me.RaisePropertyChanged("custom006")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom007() As AttributeType
+            Get
+                Return Me.custom007Field
+            End Get
+            Set
+                Me.custom007Field = value
+                Me.RaisePropertyChanged("custom007")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom008() As AttributeType
+            Get
+                Return Me.custom008Field
+            End Get
+            Set
+                Me.custom008Field = value
+                Me.RaisePropertyChanged("custom008")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom009() As AttributeType
+            Get
+                Return Me.custom009Field
+            End Get
+            Set
+                Me.custom009Field = value
+                Me.RaisePropertyChanged("custom009")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom010() As AttributeType
+            Get
+                Return Me.custom010Field
+            End Get
+            Set
+                Me.custom010Field = value
+                Me.RaisePropertyChanged("custom010")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom011() As AttributeType
+            Get
+                Return Me.custom011Field
+            End Get
+            Set
+                Me.custom011Field = value
+                Me.RaisePropertyChanged("custom011")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom012() As AttributeType
+            Get
+                Return Me.custom012Field
+            End Get
+            Set
+                Me.custom012Field = value
+                Me.RaisePropertyChanged("custom012")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom013() As AttributeType
+            Get
+                Return Me.custom013Field
+            End Get
+            Set
+                Me.custom013Field = value
+                Me.RaisePropertyChanged("custom013")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom014() As AttributeType
+            Get
+                Return Me.custom014Field
+            End Get
+            Set
+                Me.custom014Field = value
+                Me.RaisePropertyChanged("custom014")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom015() As AttributeType
+            Get
+                Return Me.custom015Field
+            End Get
+            Set
+                Me.custom015Field = value
+                Me.RaisePropertyChanged("custom015")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom016() As AttributeType
+            Get
+                Return Me.custom016Field
+            End Get
+            Set
+                Me.custom016Field = value
+                Me.RaisePropertyChanged("custom016")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom017() As AttributeType
+            Get
+                Return Me.custom017Field
+            End Get
+            Set
+                Me.custom017Field = value
+                Me.RaisePropertyChanged("custom017")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom018() As AttributeType
+            Get
+                Return Me.custom018Field
+            End Get
+            Set
+                Me.custom018Field = value
+                Me.RaisePropertyChanged("custom018")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom019() As AttributeType
+            Get
+                Return Me.custom019Field
+            End Get
+            Set
+                Me.custom019Field = value
+                Me.RaisePropertyChanged("custom019")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom020() As AttributeType
+            Get
+                Return Me.custom020Field
+            End Get
+            Set
+                Me.custom020Field = value
+                Me.RaisePropertyChanged("custom020")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom021() As AttributeType
+            Get
+                Return Me.custom021Field
+            End Get
+            Set
+                Me.custom021Field = value
+                Me.RaisePropertyChanged("custom021")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom022() As AttributeType
+            Get
+                Return Me.custom022Field
+            End Get
+            Set
+                Me.custom022Field = value
+                Me.RaisePropertyChanged("custom022")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom023() As AttributeType
+            Get
+                Return Me.custom023Field
+            End Get
+            Set
+                Me.custom023Field = value
+                Me.RaisePropertyChanged("custom023")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom024() As AttributeType
+            Get
+                Return Me.custom024Field
+            End Get
+            Set
+                Me.custom024Field = value
+                Me.RaisePropertyChanged("custom024")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom025() As AttributeType
+            Get
+                Return Me.custom025Field
+            End Get
+            Set
+                Me.custom025Field = value
+                Me.RaisePropertyChanged("custom025")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom026() As AttributeType
+            Get
+                Return Me.custom026Field
+            End Get
+            Set
+                Me.custom026Field = value
+                Me.RaisePropertyChanged("custom026")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom027() As AttributeType
+            Get
+                Return Me.custom027Field
+            End Get
+            Set
+                Me.custom027Field = value
+                Me.RaisePropertyChanged("custom027")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom028() As AttributeType
+            Get
+                Return Me.custom028Field
+            End Get
+            Set
+                Me.custom028Field = value
+                Me.RaisePropertyChanged("custom028")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom029() As AttributeType
+            Get
+                Return Me.custom029Field
+            End Get
+            Set
+                Me.custom029Field = value
+                Me.RaisePropertyChanged("custom029")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom030() As AttributeType
+            Get
+                Return Me.custom030Field
+            End Get
+            Set
+                Me.custom030Field = value
+                Me.RaisePropertyChanged("custom030")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom031() As AttributeType
+            Get
+                Return Me.custom031Field
+            End Get
+            Set
+                Me.custom031Field = value
+                Me.RaisePropertyChanged("custom031")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom032() As AttributeType
+            Get
+                Return Me.custom032Field
+            End Get
+            Set
+                Me.custom032Field = value
+                Me.RaisePropertyChanged("custom032")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom033() As AttributeType
+            Get
+                Return Me.custom033Field
+            End Get
+            Set
+                Me.custom033Field = value
+                Me.RaisePropertyChanged("custom033")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom034() As AttributeType
+            Get
+                Return Me.custom034Field
+            End Get
+            Set
+                Me.custom034Field = value
+                Me.RaisePropertyChanged("custom034")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom035() As AttributeType
+            Get
+                Return Me.custom035Field
+            End Get
+            Set
+                Me.custom035Field = value
+                Me.RaisePropertyChanged("custom035")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom036() As AttributeType
+            Get
+                Return Me.custom036Field
+            End Get
+            Set
+                Me.custom036Field = value
+                Me.RaisePropertyChanged("custom036")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom037() As AttributeType
+            Get
+                Return Me.custom037Field
+            End Get
+            Set
+                Me.custom037Field = value
+                Me.RaisePropertyChanged("custom037")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom038() As AttributeType
+            Get
+                Return Me.custom038Field
+            End Get
+            Set
+                Me.custom038Field = value
+                Me.RaisePropertyChanged("custom038")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom039() As AttributeType
+            Get
+                Return Me.custom039Field
+            End Get
+            Set
+                Me.custom039Field = value
+                Me.RaisePropertyChanged("custom039")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom040() As AttributeType
+            Get
+                Return Me.custom040Field
+            End Get
+            Set
+                Me.custom040Field = value
+                Me.RaisePropertyChanged("custom040")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom041() As AttributeType
+            Get
+                Return Me.custom041Field
+            End Get
+            Set
+                Me.custom041Field = value
+                Me.RaisePropertyChanged("custom041")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom042() As AttributeType
+            Get
+                Return Me.custom042Field
+            End Get
+            Set
+                Me.custom042Field = value
+                Me.RaisePropertyChanged("custom042")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom043() As AttributeType
+            Get
+                Return Me.custom043Field
+            End Get
+            Set
+                Me.custom043Field = value
+                Me.RaisePropertyChanged("custom043")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom044() As AttributeType
+            Get
+                Return Me.custom044Field
+            End Get
+            Set
+                Me.custom044Field = value
+                Me.RaisePropertyChanged("custom044")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom045() As AttributeType
+            Get
+                Return Me.custom045Field
+            End Get
+            Set
+                Me.custom045Field = value
+                Me.RaisePropertyChanged("custom045")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom046() As AttributeType
+            Get
+                Return Me.custom046Field
+            End Get
+            Set
+                Me.custom046Field = value
+                Me.RaisePropertyChanged("custom046")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom047() As AttributeType
+            Get
+                Return Me.custom047Field
+            End Get
+            Set
+                Me.custom047Field = value
+                Me.RaisePropertyChanged("custom047")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom048() As AttributeType
+            Get
+                Return Me.custom048Field
+            End Get
+            Set
+                Me.custom048Field = value
+                Me.RaisePropertyChanged("custom048")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom049() As AttributeType
+            Get
+                Return Me.custom049Field
+            End Get
+            Set
+                Me.custom049Field = value
+                Me.RaisePropertyChanged("custom049")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom050() As AttributeType
+            Get
+                Return Me.custom050Field
+            End Get
+            Set
+                Me.custom050Field = value
+                Me.RaisePropertyChanged("custom050")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom051() As AttributeType
+            Get
+                Return Me.custom051Field
+            End Get
+            Set
+                Me.custom051Field = value
+                Me.RaisePropertyChanged("custom051")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom052() As AttributeType
+            Get
+                Return Me.custom052Field
+            End Get
+            Set
+                Me.custom052Field = value
+                Me.RaisePropertyChanged("custom052")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom053() As AttributeType
+            Get
+                Return Me.custom053Field
+            End Get
+            Set
+                Me.custom053Field = value
+                Me.RaisePropertyChanged("custom053")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom054() As AttributeType
+            Get
+                Return Me.custom054Field
+            End Get
+            Set
+                Me.custom054Field = value
+                Me.RaisePropertyChanged("custom054")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom055() As AttributeType
+            Get
+                Return Me.custom055Field
+            End Get
+            Set
+                Me.custom055Field = value
+                Me.RaisePropertyChanged("custom055")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom056() As AttributeType
+            Get
+                Return Me.custom056Field
+            End Get
+            Set
+                Me.custom056Field = value
+                Me.RaisePropertyChanged("custom056")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom057() As AttributeType
+            Get
+                Return Me.custom057Field
+            End Get
+            Set
+                Me.custom057Field = value
+                Me.RaisePropertyChanged("custom057")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom058() As AttributeType
+            Get
+                Return Me.custom058Field
+            End Get
+            Set
+                Me.custom058Field = value
+                Me.RaisePropertyChanged("custom058")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom059() As AttributeType
+            Get
+                Return Me.custom059Field
+            End Get
+            Set
+                Me.custom059Field = value
+                Me.RaisePropertyChanged("custom059")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property custom060() As AttributeType
+            Get
+                Return Me.custom060Field
+            End Get
+            Set
+                Me.custom060Field = value
+                Me.RaisePropertyChanged("custom060")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property editDate() As AttributeType
+            Get
+                Return Me.editDateField
+            End Get
+            Set
+                ' The setter raises under the name "editDate", which must stay in step with the
+                ' property name like every other property here.
+                Me.editDateField = value
+                Me.RaisePropertyChanged("editDate")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        Public Property editClerk() As AttributeType
+            Get
+                Return Me.editClerkField
+            End Get
+            Set
+                Me.editClerkField = value
+                ' The setter raises under the name "editClerk". This is the last property in the
+                ' class, so any member added after it follows the same field, property and
+                ' notification pattern.
+                Me.RaisePropertyChanged("editClerk")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The Implements clause ties this event to INotifyPropertyChanged, so binding code that
+        ''' knows only the interface still receives the notifications.
+        ''' </summary>
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        ''' <summary>
+        ''' This is Protected so that a derived class can raise the event for members of its own.
+        ''' The name is passed to listeners exactly as given, with no check that such a property
+        ''' exists.
+        ''' </summary>
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            ' Copying the event's delegate into a local before testing it means the test and the
+            ' call see the same handler list. A last handler removed on another thread between the
+            ' two steps therefore cannot cause a NullReferenceException. PropertyChangedEvent is
+            ' the hidden field Visual Basic declares behind the PropertyChanged event.
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                ' Handlers run synchronously on the thread that assigned the property. An
+                ' exception thrown by a handler leaves the property setter, but the new value has
+                ' already been stored by then.
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Partial Public Class AeSFndCUdfTypeDetails
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        ''' <summary>
+        ''' This class declares no data members, so an instance serializes as an empty element. Any
+        ''' child elements received for it are not kept.
+        ''' </summary>
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            ' The local copy guards against a handler being removed on another thread between the
+            ' null test and the call, for the same reason as in the other classes.
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class AeSFndDType
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        ''' <summary>
+        ''' The attributes and details properties carry explicit element orders 0 and 1, so
+        ''' attributes is always written before details and is expected first when reading.
+        ''' XmlSerializer requires an Order value on every element member once any member has one.
+        ''' Any member added to this class therefore needs an Order value too.
+        ''' </summary>
+        Private attributesField As AeSFndDTypeAttributes
+        
+        Private detailsField As AeSFndDTypeDetails
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        Public Property attributes() As AeSFndDTypeAttributes
+            Get
+                ' Nothing is returned until a value has been assigned or read from XML.
+                ' XmlSerializer leaves a Nothing member out of the output, so an unset attributes
+                ' element is simply not sent.
+                Return Me.attributesField
+            End Get
+            Set
+                Me.attributesField = value
+                ' This fires only when the details reference itself is replaced. Changes made
+                ' through the nested object's own setters raise PropertyChanged on that object,
+                ' not on this one.
+                Me.RaisePropertyChanged("attributes")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+        Public Property details() As AeSFndDTypeDetails
+            Get
+                Return Me.detailsField
+            End Get
+            Set
+                Me.detailsField = value
+                ' Replacing details raises only "details"; the attributes property is not reported
+                ' as changed.
+                Me.RaisePropertyChanged("details")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            ' The delegate is copied before the test so that a concurrent removal of the last
+            ' handler cannot turn the call into a NullReferenceException.
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+End Namespace

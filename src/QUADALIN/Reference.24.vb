@@ -1,0 +1,1111 @@
+Imports System.Xml.Serialization
+Imports System.ServiceModel
+
+Namespace QUADALIN
+
+    ''' <summary>
+    ''' AnonymousType means this class maps to an inline schema type. Its class name never appears
+    ''' in the XML; only the element name of the property that holds it does.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Public Class AeIPoeEUdfTypeAttributes
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        ''' <summary>
+        ''' Every field starts as Nothing, and XmlSerializer skips null members. Only the custom
+        ''' fields that have been assigned appear in the outgoing XML, and absent incoming elements
+        ''' leave their field Nothing.
+        ''' </summary>
+        Private custom001Field As AttributeType
+
+        Private custom002Field As AttributeType
+
+        Private custom003Field As AttributeType
+
+        Private custom004Field As AttributeType
+
+        Private custom005Field As AttributeType
+
+        Private custom006Field As AttributeType
+
+        Private custom007Field As AttributeType
+
+        Private custom008Field As AttributeType
+
+        Private custom009Field As AttributeType
+
+        Private custom010Field As AttributeType
+
+        Private custom011Field As AttributeType
+
+        Private custom012Field As AttributeType
+
+        Private custom013Field As AttributeType
+
+        Private custom014Field As AttributeType
+
+        Private custom015Field As AttributeType
+
+        Private custom016Field As AttributeType
+
+        Private custom017Field As AttributeType
+
+        Private custom018Field As AttributeType
+
+        Private custom019Field As AttributeType
+
+        Private custom020Field As AttributeType
+
+        Private custom021Field As AttributeType
+
+        Private custom022Field As AttributeType
+
+        Private custom023Field As AttributeType
+
+        Private custom024Field As AttributeType
+
+        Private custom025Field As AttributeType
+
+        Private custom026Field As AttributeType
+
+        Private custom027Field As AttributeType
+
+        Private custom028Field As AttributeType
+
+        Private custom029Field As AttributeType
+
+        Private custom030Field As AttributeType
+
+        Private custom031Field As AttributeType
+
+        Private custom032Field As AttributeType
+
+        Private custom033Field As AttributeType
+
+        Private custom034Field As AttributeType
+
+        Private custom035Field As AttributeType
+
+        Private custom036Field As AttributeType
+
+        Private custom037Field As AttributeType
+
+        Private custom038Field As AttributeType
+
+        Private custom039Field As AttributeType
+
+        Private custom040Field As AttributeType
+
+        Private custom041Field As AttributeType
+
+        Private custom042Field As AttributeType
+
+        Private custom043Field As AttributeType
+
+        Private custom044Field As AttributeType
+
+        Private custom045Field As AttributeType
+
+        Private custom046Field As AttributeType
+
+        Private custom047Field As AttributeType
+
+        Private custom048Field As AttributeType
+
+        Private custom049Field As AttributeType
+
+        Private custom050Field As AttributeType
+
+        Private custom051Field As AttributeType
+
+        Private custom052Field As AttributeType
+
+        Private custom053Field As AttributeType
+
+        Private custom054Field As AttributeType
+
+        Private custom055Field As AttributeType
+
+        Private custom056Field As AttributeType
+
+        Private custom057Field As AttributeType
+
+        Private custom058Field As AttributeType
+
+        Private custom059Field As AttributeType
+
+        Private custom060Field As AttributeType
+
+        ''' <summary>
+        ''' Typed as AttributeType like the custom fields, not as a date. Any edit date arrives in
+        ''' whatever form AttributeType carries, and callers must convert it themselves.
+        ''' </summary>
+        Private editDateField As AttributeType
+
+        Private editClerkField As AttributeType
+
+        Private poCodeField As AttributeType
+
+        ''' <summary>
+        ''' With no XmlElement attribute, the property name is the XML element name and is matched
+        ''' case-sensitively. Renaming any property in this class changes what is sent and what can
+        ''' be read back.
+        ''' </summary>
+        Public Property custom001() As AttributeType
+            Get
+                Return Me.custom001Field
+            End Get
+            Set(value As AttributeType)
+                ' The setter raises PropertyChanged on every assignment, even when the new value
+                ' is the same object. The same holds for every property setter in these classes.
+                Me.custom001Field = value
+                Me.RaisePropertyChanged("custom001")
+            End Set
+        End Property
+
+        Public Property custom002() As AttributeType
+            Get
+                Return Me.custom002Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom002Field = value
+                Me.RaisePropertyChanged("custom002")
+            End Set
+        End Property
+
+        Public Property custom003() As AttributeType
+            Get
+                Return Me.custom003Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom003Field = value
+                Me.RaisePropertyChanged("custom003")
+            End Set
+        End Property
+
+        Public Property custom004() As AttributeType
+            Get
+                Return Me.custom004Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom004Field = value
+                Me.RaisePropertyChanged("custom004")
+            End Set
+        End Property
+
+        Public Property custom005() As AttributeType
+            Get
+                Return Me.custom005Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom005Field = value
+                Me.RaisePropertyChanged("custom005")
+            End Set
+        End Property
+
+        Public Property custom006() As AttributeType
+            Get
+                Return Me.custom006Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom006Field = value
+                Me.RaisePropertyChanged("custom006")
+            End Set
+        End Property
+
+        Public Property custom007() As AttributeType
+            Get
+                Return Me.custom007Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom007Field = value
+                Me.RaisePropertyChanged("custom007")
+            End Set
+        End Property
+
+        Public Property custom008() As AttributeType
+            Get
+                Return Me.custom008Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom008Field = value
+                Me.RaisePropertyChanged("custom008")
+            End Set
+        End Property
+
+        Public Property custom009() As AttributeType
+            Get
+                Return Me.custom009Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom009Field = value
+                Me.RaisePropertyChanged("custom009")
+            End Set
+        End Property
+
+        Public Property custom010() As AttributeType
+            Get
+                Return Me.custom010Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom010Field = value
+                Me.RaisePropertyChanged("custom010")
+            End Set
+        End Property
+
+        Public Property custom011() As AttributeType
+            Get
+                Return Me.custom011Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom011Field = value
+                Me.RaisePropertyChanged("custom011")
+            End Set
+        End Property
+
+        Public Property custom012() As AttributeType
+            Get
+                Return Me.custom012Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom012Field = value
+                Me.RaisePropertyChanged("custom012")
+            End Set
+        End Property
+
+        Public Property custom013() As AttributeType
+            Get
+                Return Me.custom013Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom013Field = value
+                Me.RaisePropertyChanged("custom013")
+            End Set
+        End Property
+
+        Public Property custom014() As AttributeType
+            Get
+                Return Me.custom014Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom014Field = value
+                Me.RaisePropertyChanged("custom014")
+            End Set
+        End Property
+
+        Public Property custom015() As AttributeType
+            Get
+                Return Me.custom015Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom015Field = value
+                Me.RaisePropertyChanged("custom015")
+            End Set
+        End Property
+
+        Public Property custom016() As AttributeType
+            Get
+                Return Me.custom016Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom016Field = value
+                Me.RaisePropertyChanged("custom016")
+            End Set
+        End Property
+
+        Public Property custom017() As AttributeType
+            Get
+                Return Me.custom017Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom017Field = value
+                Me.RaisePropertyChanged("custom017")
+            End Set
+        End Property
+
+        Public Property custom018() As AttributeType
+            Get
+                Return Me.custom018Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom018Field = value
+                Me.RaisePropertyChanged("custom018")
+            End Set
+        End Property
+
+        Public Property custom019() As AttributeType
+            Get
+                Return Me.custom019Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom019Field = value
+                Me.RaisePropertyChanged("custom019")
+            End Set
+        End Property
+
+        Public Property custom020() As AttributeType
+            Get
+                Return Me.custom020Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom020Field = value
+                Me.RaisePropertyChanged("custom020")
+            End Set
+        End Property
+
+        Public Property custom021() As AttributeType
+            Get
+                Return Me.custom021Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom021Field = value
+                Me.RaisePropertyChanged("custom021")
+            End Set
+        End Property
+
+        Public Property custom022() As AttributeType
+            Get
+                Return Me.custom022Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom022Field = value
+                Me.RaisePropertyChanged("custom022")
+            End Set
+        End Property
+
+        Public Property custom023() As AttributeType
+            Get
+                Return Me.custom023Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom023Field = value
+                Me.RaisePropertyChanged("custom023")
+            End Set
+        End Property
+
+        Public Property custom024() As AttributeType
+            Get
+                Return Me.custom024Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom024Field = value
+                Me.RaisePropertyChanged("custom024")
+            End Set
+        End Property
+
+        Public Property custom025() As AttributeType
+            Get
+                Return Me.custom025Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom025Field = value
+                Me.RaisePropertyChanged("custom025")
+            End Set
+        End Property
+
+        Public Property custom026() As AttributeType
+            Get
+                Return Me.custom026Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom026Field = value
+                Me.RaisePropertyChanged("custom026")
+            End Set
+        End Property
+
+        Public Property custom027() As AttributeType
+            Get
+                Return Me.custom027Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom027Field = value
+                Me.RaisePropertyChanged("custom027")
+            End Set
+        End Property
+
+        Public Property custom028() As AttributeType
+            Get
+                Return Me.custom028Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom028Field = value
+                Me.RaisePropertyChanged("custom028")
+            End Set
+        End Property
+
+        Public Property custom029() As AttributeType
+            Get
+                Return Me.custom029Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom029Field = value
+                Me.RaisePropertyChanged("custom029")
+            End Set
+        End Property
+
+        Public Property custom030() As AttributeType
+            Get
+                Return Me.custom030Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom030Field = value
+                Me.RaisePropertyChanged("custom030")
+            End Set
+        End Property
+
+        Public Property custom031() As AttributeType
+            Get
+                Return Me.custom031Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom031Field = value
+                Me.RaisePropertyChanged("custom031")
+            End Set
+        End Property
+
+        Public Property custom032() As AttributeType
+            Get
+                Return Me.custom032Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom032Field = value
+                Me.RaisePropertyChanged("custom032")
+            End Set
+        End Property
+
+        Public Property custom033() As AttributeType
+            Get
+                Return Me.custom033Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom033Field = value
+                Me.RaisePropertyChanged("custom033")
+            End Set
+        End Property
+
+        Public Property custom034() As AttributeType
+            Get
+                Return Me.custom034Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom034Field = value
+                Me.RaisePropertyChanged("custom034")
+            End Set
+        End Property
+
+        Public Property custom035() As AttributeType
+            Get
+                Return Me.custom035Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom035Field = value
+                Me.RaisePropertyChanged("custom035")
+            End Set
+        End Property
+
+        Public Property custom036() As AttributeType
+            Get
+                Return Me.custom036Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom036Field = value
+                Me.RaisePropertyChanged("custom036")
+            End Set
+        End Property
+
+        Public Property custom037() As AttributeType
+            Get
+                Return Me.custom037Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom037Field = value
+                Me.RaisePropertyChanged("custom037")
+            End Set
+        End Property
+
+        Public Property custom038() As AttributeType
+            Get
+                Return Me.custom038Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom038Field = value
+                Me.RaisePropertyChanged("custom038")
+            End Set
+        End Property
+
+        Public Property custom039() As AttributeType
+            Get
+                Return Me.custom039Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom039Field = value
+                Me.RaisePropertyChanged("custom039")
+            End Set
+        End Property
+
+        Public Property custom040() As AttributeType
+            Get
+                Return Me.custom040Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom040Field = value
+                Me.RaisePropertyChanged("custom040")
+            End Set
+        End Property
+
+        Public Property custom041() As AttributeType
+            Get
+                Return Me.custom041Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom041Field = value
+                Me.RaisePropertyChanged("custom041")
+            End Set
+        End Property
+
+        Public Property custom042() As AttributeType
+            Get
+                Return Me.custom042Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom042Field = value
+                Me.RaisePropertyChanged("custom042")
+            End Set
+        End Property
+
+        Public Property custom043() As AttributeType
+            Get
+                Return Me.custom043Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom043Field = value
+                Me.RaisePropertyChanged("custom043")
+            End Set
+        End Property
+
+        Public Property custom044() As AttributeType
+            Get
+                Return Me.custom044Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom044Field = value
+                Me.RaisePropertyChanged("custom044")
+            End Set
+        End Property
+
+        Public Property custom045() As AttributeType
+            Get
+                Return Me.custom045Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom045Field = value
+                Me.RaisePropertyChanged("custom045")
+            End Set
+        End Property
+
+        Public Property custom046() As AttributeType
+            Get
+                Return Me.custom046Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom046Field = value
+                Me.RaisePropertyChanged("custom046")
+            End Set
+        End Property
+
+        Public Property custom047() As AttributeType
+            Get
+                Return Me.custom047Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom047Field = value
+                Me.RaisePropertyChanged("custom047")
+            End Set
+        End Property
+
+        Public Property custom048() As AttributeType
+            Get
+                Return Me.custom048Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom048Field = value
+                Me.RaisePropertyChanged("custom048")
+            End Set
+        End Property
+
+        Public Property custom049() As AttributeType
+            Get
+                Return Me.custom049Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom049Field = value
+                Me.RaisePropertyChanged("custom049")
+            End Set
+        End Property
+
+        Public Property custom050() As AttributeType
+            Get
+                Return Me.custom050Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom050Field = value
+                Me.RaisePropertyChanged("custom050")
+            End Set
+        End Property
+
+        Public Property custom051() As AttributeType
+            Get
+                Return Me.custom051Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom051Field = value
+                Me.RaisePropertyChanged("custom051")
+            End Set
+        End Property
+
+        Public Property custom052() As AttributeType
+            Get
+                Return Me.custom052Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom052Field = value
+                Me.RaisePropertyChanged("custom052")
+            End Set
+        End Property
+
+        Public Property custom053() As AttributeType
+            Get
+                Return Me.custom053Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom053Field = value
+                Me.RaisePropertyChanged("custom053")
+            End Set
+        End Property
+
+        Public Property custom054() As AttributeType
+            Get
+                Return Me.custom054Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom054Field = value
+                Me.RaisePropertyChanged("custom054")
+            End Set
+        End Property
+
+        Public Property custom055() As AttributeType
+            Get
+                Return Me.custom055Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom055Field = value
+                Me.RaisePropertyChanged("custom055")
+            End Set
+        End Property
+
+        Public Property custom056() As AttributeType
+            Get
+                Return Me.custom056Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom056Field = value
+                Me.RaisePropertyChanged("custom056")
+            End Set
+        End Property
+
+        Public Property custom057() As AttributeType
+            Get
+                Return Me.custom057Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom057Field = value
+                Me.RaisePropertyChanged("custom057")
+            End Set
+        End Property
+
+        Public Property custom058() As AttributeType
+            Get
+                Return Me.custom058Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom058Field = value
+                Me.RaisePropertyChanged("custom058")
+            End Set
+        End Property
+
+        Public Property custom059() As AttributeType
+            Get
+                Return Me.custom059Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom059Field = value
+                Me.RaisePropertyChanged("custom059")
+            End Set
+        End Property
+
+        Public Property custom060() As AttributeType
+            Get
+                Return Me.custom060Field
+            End Get
+            Set(value As AttributeType)
+                Me.custom060Field = value
+                Me.RaisePropertyChanged("custom060")
+            End Set
+        End Property
+
+        Public Property editDate() As AttributeType
+            Get
+                Return Me.editDateField
+            End Get
+            Set(value As AttributeType)
+                Me.editDateField = value
+                Me.RaisePropertyChanged("editDate")
+            End Set
+        End Property
+
+        Public Property editClerk() As AttributeType
+            Get
+                Return Me.editClerkField
+            End Get
+            Set(value As AttributeType)
+                Me.editClerkField = value
+                Me.RaisePropertyChanged("editClerk")
+            End Set
+        End Property
+
+        Public Property poCode() As AttributeType
+            Get
+                Return Me.poCodeField
+            End Get
+            Set(value As AttributeType)
+                Me.poCodeField = value
+                Me.RaisePropertyChanged("poCode")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Every setter raises this event with the property's exact name, so binding code sees the
+        ''' same names that appear in the XML.
+        ''' </summary>
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(propertyName As String)
+            ' In Visual Basic, RaiseEvent does nothing when no handler is attached. Objects built
+            ' by the serializer therefore need no subscriber before their setters run.
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' This class has no properties, so it serializes as an empty element. Any child elements that
+    ''' arrive inside an incoming details element are not kept when it is deserialized.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Public Class AeIPoeEUdfTypeDetails
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class findAeIPoeEByKeyRequest
+        
+        ''' <summary>
+        ''' The request's only body member; Order 0 is its position in the body.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services", Order:=0)>  _
+        Public findAeIPoeEByKey As findAeIPoeEByKey
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        ''' <summary>
+        ''' Sets the body member at construction so the request can be built in one step.
+        ''' </summary>
+        Public Sub New(findAeIPoeEByKey As findAeIPoeEByKey)
+            MyBase.New
+            Me.findAeIPoeEByKey = findAeIPoeEByKey
+        End Sub
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class findAeIPoeEByKeyResponse
+        
+        ''' <summary>
+        ''' Stays Nothing when the response body holds no matching element.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services", Order:=0)>  _
+        Public aeIPoeE As AeIPoeEType
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(aeIPoeE As AeIPoeEType)
+            MyBase.New
+            Me.aeIPoeE = aeIPoeE
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' Each instance owns one channel to the service. Close it when done. After a fault, abort it
+    ''' instead, since a faulted channel throws when closed.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
+    Public Class findAeIPoeEByKeyPortTypeClient
+        Inherits System.ServiceModel.ClientBase(Of OnlineForms.QUADALIN.findAeIPoeEByKeyPortType)
+        Implements OnlineForms.QUADALIN.findAeIPoeEByKeyPortType
+        
+        ''' <summary>
+        ''' Uses the single endpoint configured for this contract. If the configuration holds none,
+        ''' or more than one, construction throws.
+        ''' </summary>
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        ''' <summary>
+        ''' The name must match an endpoint entry in the application configuration.
+        ''' </summary>
+        Public Sub New(endpointConfigurationName As String)
+            MyBase.New(endpointConfigurationName)
+        End Sub
+        
+        ''' <summary>
+        ''' The address given here replaces the address in the named endpoint's configuration, while
+        ''' the binding still comes from that configuration.
+        ''' </summary>
+        Public Sub New(endpointConfigurationName As String, remoteAddress As String)
+            MyBase.New(endpointConfigurationName, remoteAddress)
+        End Sub
+        
+        Public Sub New(endpointConfigurationName As String, remoteAddress As System.ServiceModel.EndpointAddress)
+            MyBase.New(endpointConfigurationName, remoteAddress)
+        End Sub
+        
+        ''' <summary>
+        ''' Needs no configuration entry; the binding and the address are both supplied in code.
+        ''' </summary>
+        Public Sub New(binding As System.ServiceModel.Channels.Binding, remoteAddress As System.ServiceModel.EndpointAddress)
+            MyBase.New(binding, remoteAddress)
+        End Sub
+        
+        ''' <summary>
+        ''' Hidden from IntelliSense. It works with the raw message contracts, and the overloads
+        ''' below both call it through the interface.
+        ''' </summary>
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function QUADALIN_findAeIPoeEByKeyPortType_findAeIPoeEByKey(request As OnlineForms.QUADALIN.findAeIPoeEByKeyRequest) As OnlineForms.QUADALIN.findAeIPoeEByKeyResponse Implements OnlineForms.QUADALIN.findAeIPoeEByKeyPortType.findAeIPoeEByKey
+            ' If the client was not opened explicitly, the channel opens on its first use here.
+            Return MyBase.Channel.findAeIPoeEByKey(request)
+        End Function
+        
+        Public Function findAeIPoeEByKey(findAeIPoeEByKey1 As OnlineForms.QUADALIN.findAeIPoeEByKey) As OnlineForms.QUADALIN.AeIPoeEType
+            ' The request object exists only to carry the key element into the message body.
+            Dim inValue As OnlineForms.QUADALIN.findAeIPoeEByKeyRequest = New OnlineForms.QUADALIN.findAeIPoeEByKeyRequest
+            inValue.findAeIPoeEByKey = findAeIPoeEByKey1
+            ' Casting to the contract interface routes the call through the explicit
+            ' implementation above, which is the only code here that reaches the channel.
+            Dim retVal As OnlineForms.QUADALIN.findAeIPoeEByKeyResponse = CType(Me,OnlineForms.QUADALIN.findAeIPoeEByKeyPortType).findAeIPoeEByKey(inValue)
+            ' Only the single body member is handed back. If the response carried no aeIPoeE
+            ' element, this is Nothing rather than an error, so callers must check for a missing
+            ' record themselves.
+            Return retVal.aeIPoeE
+        End Function
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function QUADALIN_findAeIPoeEByKeyPortType_findAeIPoeEByKeyAsync(request As OnlineForms.QUADALIN.findAeIPoeEByKeyRequest) As System.Threading.Tasks.Task(Of OnlineForms.QUADALIN.findAeIPoeEByKeyResponse) Implements OnlineForms.QUADALIN.findAeIPoeEByKeyPortType.findAeIPoeEByKeyAsync
+            Return MyBase.Channel.findAeIPoeEByKeyAsync(request)
+        End Function
+        
+        ''' <summary>
+        ''' Unlike the synchronous findAeIPoeEByKey, this returns the whole response message, so
+        ''' callers read aeIPoeE from the task's result themselves. Transport errors and service
+        ''' faults surface when the task is awaited, not when this method is called.
+        ''' </summary>
+        Public Function findAeIPoeEByKeyAsync(findAeIPoeEByKey As OnlineForms.QUADALIN.findAeIPoeEByKey) As System.Threading.Tasks.Task(Of OnlineForms.QUADALIN.findAeIPoeEByKeyResponse)
+            Dim inValue As OnlineForms.QUADALIN.findAeIPoeEByKeyRequest = New OnlineForms.QUADALIN.findAeIPoeEByKeyRequest()
+            inValue.findAeIPoeEByKey = findAeIPoeEByKey
+            Return CType(Me,OnlineForms.QUADALIN.findAeIPoeEByKeyPortType).findAeIPoeEByKeyAsync(inValue)
+        End Function
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Public Class findAePPhsEByDocument
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        ''' <summary>
+        ''' Nothing by default. XmlSerializer omits null element members, so no aePPhsE element is
+        ''' written until one is assigned.
+        ''' </summary>
+        Private aePPhsEField As AePPhsEType
+
+        Private listField() As SortObjectType
+
+        Private facadeField As FacadeType
+
+        ''' <summary>
+        ''' False by default, so facade is not serialized until this is set True.
+        ''' </summary>
+        Private facadeFieldSpecified As Boolean
+
+        Public Sub New()
+            MyBase.New
+            ' The default only reaches the wire once facadeSpecified is True. While it stays
+            ' False, XmlSerializer leaves the facade attribute out entirely, and the service gets
+            ' no facade value at all.
+            Me.facadeField = FacadeType.WORKMGT
+        End Sub
+
+        ''' <summary>
+        ''' Once one member carries an explicit Order, XmlSerializer requires an Order on every
+        ''' element member of the class. A new element property here needs its own Order value, or
+        ''' serialization fails at runtime. Order 0 writes aePPhsE before list.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        Public Property aePPhsE() As AePPhsEType
+            Get
+                Return Me.aePPhsEField
+            End Get
+            Set(value As AePPhsEType)
+                ' Only this reference change is reported. Edits made inside the nested object
+                ' raise events on that object alone.
+                Me.aePPhsEField = value
+                Me.RaisePropertyChanged("aePPhsE")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The array is written as a list element holding one sortOrder child per entry. With
+        ''' IsNullable false, Nothing entries are skipped instead of being written as nil elements,
+        ''' so the count sent can be lower than the array length. When the array itself is Nothing,
+        ''' no list element is written.
+        ''' </summary>
+        <System.Xml.Serialization.XmlArrayItemAttribute("sortOrder", IsNullable:=false),  _
+         System.Xml.Serialization.XmlArrayAttribute(Order:=1)>  _
+        Public Property list() As SortObjectType()
+            Get
+                Return Me.listField
+            End Get
+            Set(value() As SortObjectType)
+                ' The array is kept by reference, so changing an entry in place does not raise
+                ' PropertyChanged; only assigning a new array does.
+                Me.listField = value
+                Me.RaisePropertyChanged("list")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Written as an XML attribute of the enclosing element rather than a child element, so it
+        ''' takes no Order value.
+        ''' </summary>
+        <System.Xml.Serialization.XmlAttributeAttribute()>  _
+        Public Property facade() As FacadeType
+            Get
+                Return Me.facadeField
+            End Get
+            Set(value As FacadeType)
+                ' Setting facade does not set facadeSpecified. Callers must set both, or the new
+                ' value is never sent.
+                Me.facadeField = value
+                Me.RaisePropertyChanged("facade")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' XmlSerializer pairs this flag with facade by the "Specified" naming convention, so
+        ''' renaming either property breaks the pairing. XmlIgnore keeps the flag itself out of the
+        ''' XML.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property facadeSpecified() As Boolean
+            Get
+                Return Me.facadeFieldSpecified
+            End Get
+            Set(value As Boolean)
+                Me.facadeFieldSpecified = value
+                Me.RaisePropertyChanged("facadeSpecified")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Public Class AePPhsEType
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private attributesField As AePPhsETypeAttributes
+
+        Private detailsField As AePPhsETypeDetails
+
+        ''' <summary>
+        ''' Orders 0 and 1 make the serializer write attributes before details. New element members
+        ''' also need an Order value.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        Public Property attributes() As AePPhsETypeAttributes
+            Get
+                Return Me.attributesField
+            End Get
+            Set(value As AePPhsETypeAttributes)
+                Me.attributesField = value
+                Me.RaisePropertyChanged("attributes")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+        Public Property details() As AePPhsETypeDetails
+            Get
+                Return Me.detailsField
+            End Get
+            Set(value As AePPhsETypeDetails)
+                Me.detailsField = value
+                Me.RaisePropertyChanged("details")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+End Namespace
