@@ -21,7 +21,7 @@ Public Class DBConn
 
 
             Dim myConnection As New OleDbConnection(connStr)  'OleDb connection
-            Dim sendMail As SendEmail
+            Dim sendMail As New SendEmail
 
             Try
                 myConnection.Open()
@@ -82,7 +82,7 @@ Public Class DBConn
             Dim ds As DataSet
             Dim d As OleDbDataAdapter
             Dim mycon As New OleDb.OleDbConnection(Connstr)
-            Dim sendMail As SendEmail
+            Dim sendMail As New SendEmail
             Try
 
                 mycon.Open()
@@ -108,7 +108,7 @@ Public Class DBConn
             Dim ds As DataSet
             Dim d As OleDbDataAdapter
             Dim mycon As New OleDb.OleDbConnection(Connstr)
-            Dim sendMail As SendEmail
+            Dim sendMail As New SendEmail
             Try
 
                 mycon.Open()
@@ -136,7 +136,7 @@ Public Class DBConn
                               ByVal Member3 As String, ByVal Member3Phone As String, ByVal Member3Email As String)
 
             Dim myConnection As New OleDbConnection(connStr)  'OleDb connection
-            Dim sendMail As SendEmail
+            Dim sendMail As New SendEmail
 
             Try
                 myConnection.Open()
