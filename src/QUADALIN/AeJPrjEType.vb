@@ -1,0 +1,54 @@
+Option Strict On
+Option Explicit On
+
+Namespace QUADALIN
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Public Class AeJPrjEType
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        ''' <summary>
+        ''' The attributes and details elements follow the same fixed Order 0 and 1 sequence as the
+        ''' task type.
+        ''' </summary>
+        Private attributesField As AeJPrjETypeAttributes
+        
+        Private detailsField As AeJPrjETypeDetails
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        Public Property attributes() As AeJPrjETypeAttributes
+            Get
+                Return Me.attributesField
+            End Get
+            Set
+                Me.attributesField = value
+                Me.RaisePropertyChanged("attributes")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+        Public Property details() As AeJPrjETypeDetails
+            Get
+                Return Me.detailsField
+            End Get
+            Set
+                Me.detailsField = value
+                Me.RaisePropertyChanged("details")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+End Namespace

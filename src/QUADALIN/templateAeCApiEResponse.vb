@@ -1,0 +1,34 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.ServiceModel
+Imports System.Xml.Serialization
+
+Namespace QUADALIN
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class templateAeCApiEResponse
+        
+        '''<remarks/>
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services", Order:=0)>  _
+        Public aeCApiE As AeCApiEType
+        
+        '''<remarks/>
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        '''<remarks/>
+        Public Sub New(ByVal aeCApiE As AeCApiEType)
+            MyBase.New
+            Me.aeCApiE = aeCApiE
+        End Sub
+    End Class
+End Namespace

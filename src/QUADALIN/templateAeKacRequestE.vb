@@ -1,0 +1,55 @@
+
+
+Namespace QUADALIN
+    
+    ''' <summary>
+    ''' Template request with no body element, only the facade attribute. Its KEY default is omitted
+    ''' unless facadeSpecified is True.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Public Class templateAeKacRequestE
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private facadeField As FacadeType
+        
+        Private facadeFieldSpecified As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.facadeField = FacadeType.KEY
+        End Sub
+        
+        <System.Xml.Serialization.XmlAttributeAttribute()>  _
+        Public Property facade() As FacadeType
+            Get
+                Return Me.facadeField
+            End Get
+            Set
+                Me.facadeField = value
+                Me.RaisePropertyChanged("facade")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property facadeSpecified() As Boolean
+            Get
+                Return Me.facadeFieldSpecified
+            End Get
+            Set
+                Me.facadeFieldSpecified = value
+                Me.RaisePropertyChanged("facadeSpecified")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+End Namespace
