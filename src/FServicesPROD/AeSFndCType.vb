@@ -1,0 +1,60 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.ServiceModel
+Imports System.Threading.Tasks
+Imports System.Xml.Serialization
+
+Namespace FServicesPROD
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class AeSFndCType
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private attributesField As AeSFndCTypeAttributes
+        
+        Private detailsField As AeSFndCTypeDetails
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        Public Property attributes() As AeSFndCTypeAttributes
+            Get
+                Return Me.attributesField
+            End Get
+            Set
+                Me.attributesField = value
+                Me.RaisePropertyChanged("attributes")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+        Public Property details() As AeSFndCTypeDetails
+            Get
+                Return Me.detailsField
+            End Get
+            Set
+                Me.detailsField = value
+                Me.RaisePropertyChanged("details")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,55 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace FServicesPROD
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Public Class AeSUsrDUdfType
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private attributesField As AeSUsrDUdfTypeAttributes
+        
+        Private detailsField As AeSUsrDUdfTypeDetails
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        Public Property attributes() As AeSUsrDUdfTypeAttributes
+            Get
+                Return Me.attributesField
+            End Get
+            Set
+                Me.attributesField = value
+                Me.RaisePropertyChanged("attributes")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+        Public Property details() As AeSUsrDUdfTypeDetails
+            Get
+                Return Me.detailsField
+            End Get
+            Set
+                Me.detailsField = value
+                Me.RaisePropertyChanged("details")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+End Namespace

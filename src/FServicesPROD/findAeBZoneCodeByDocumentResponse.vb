@@ -1,0 +1,29 @@
+Option Strict Off
+Option Explicit On
+
+Namespace FServicesPROD
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class findAeBZoneCodeByDocumentResponse
+        
+        '''<remarks/>
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://maximus.com/assetworks/fmax-web-services", Order:=0),  _
+         System.Xml.Serialization.XmlArrayItemAttribute("aeBZoneCode", IsNullable:=false)>  _
+        Public aeBZoneCodeList() As AeBZoneCodeType
+        
+        '''<remarks/>
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        '''<remarks/>
+        Public Sub New(ByVal aeBZoneCodeList() As AeBZoneCodeType)
+            MyBase.New
+            Me.aeBZoneCodeList = aeBZoneCodeList
+        End Sub
+    End Class
+End Namespace

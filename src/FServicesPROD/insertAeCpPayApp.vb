@@ -1,0 +1,72 @@
+Option Strict Off
+Option Explicit On
+
+Namespace FServicesPROD
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.34234"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://maximus.com/assetworks/fmax-web-services")>  _
+    Public Class insertAeCpPayApp
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private aeCpPayAppField As AeCpPayAppType
+        
+        Private facadeField As FacadeType
+        
+        Private facadeFieldSpecified As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.facadeField = FacadeType.PURCHASING
+        End Sub
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        Public Property aeCpPayApp() As AeCpPayAppType
+            Get
+                Return Me.aeCpPayAppField
+            End Get
+            Set
+                Me.aeCpPayAppField = value
+                Me.RaisePropertyChanged("aeCpPayApp")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlAttributeAttribute()>  _
+        Public Property facade() As FacadeType
+            Get
+                Return Me.facadeField
+            End Get
+            Set
+                Me.facadeField = value
+                Me.RaisePropertyChanged("facade")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property facadeSpecified() As Boolean
+            Get
+                Return Me.facadeFieldSpecified
+            End Get
+            Set
+                Me.facadeFieldSpecified = value
+                Me.RaisePropertyChanged("facadeSpecified")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (handler) Is Nothing) Then
+                handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+End Namespace
