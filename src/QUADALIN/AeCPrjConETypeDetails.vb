@@ -13,6 +13,34 @@ Namespace QUADALIN
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
         
+        Private aeCPrjConDListField() As AeCPrjConDType
+        
+        Private aeCPrjConEUdfListField() As AeCPrjConEUdfType
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlArrayItemAttribute("aeCPrjConD", IsNullable:=false)>  _
+        Public Property aeCPrjConDList() As AeCPrjConDType()
+            Get
+                Return Me.aeCPrjConDListField
+            End Get
+            Set
+                Me.aeCPrjConDListField = value
+                Me.RaisePropertyChanged("aeCPrjConDList")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlArrayItemAttribute("aeCPrjConEUdf", IsNullable:=false)>  _
+        Public Property aeCPrjConEUdfList() As AeCPrjConEUdfType()
+            Get
+                Return Me.aeCPrjConEUdfListField
+            End Get
+            Set
+                Me.aeCPrjConEUdfListField = value
+                Me.RaisePropertyChanged("aeCPrjConEUdfList")
+            End Set
+        End Property
+        
         Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)

@@ -15,6 +15,8 @@ Namespace QUADALIN
         
         Private aeCpExtAcctListField() As AeCpExtAcctType
         
+        Private aeCpExtFundListField() As AeCpExtFundType
+        
         '''<remarks/>
         <System.Xml.Serialization.XmlArrayItemAttribute("aeCpExtAcct", IsNullable:=false)>  _
         Public Property aeCpExtAcctList() As AeCpExtAcctType()
@@ -24,6 +26,18 @@ Namespace QUADALIN
             Set
                 Me.aeCpExtAcctListField = value
                 Me.RaisePropertyChanged("aeCpExtAcctList")
+            End Set
+        End Property
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlArrayItemAttribute("aeCpExtFund", IsNullable:=false)>  _
+        Public Property aeCpExtFundList() As AeCpExtFundType()
+            Get
+                Return Me.aeCpExtFundListField
+            End Get
+            Set
+                Me.aeCpExtFundListField = value
+                Me.RaisePropertyChanged("aeCpExtFundList")
             End Set
         End Property
         

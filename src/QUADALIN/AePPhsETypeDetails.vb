@@ -13,9 +13,23 @@ Namespace QUADALIN
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
         
+        Private aePPhsAstPkgDListField() As AePPhsAstPkgDType
+        
         Private aePPhsKitsDListField() As AePPhsKitsDType
         
         Private aePPhsTradesDListField() As AePPhsTradesDType
+        
+        '''<remarks/>
+        <System.Xml.Serialization.XmlArrayItemAttribute("aePPhsAstPkgD", IsNullable:=false)>  _
+        Public Property aePPhsAstPkgDList() As AePPhsAstPkgDType()
+            Get
+                Return Me.aePPhsAstPkgDListField
+            End Get
+            Set
+                Me.aePPhsAstPkgDListField = value
+                Me.RaisePropertyChanged("aePPhsAstPkgDList")
+            End Set
+        End Property
         
         '''<remarks/>
         <System.Xml.Serialization.XmlArrayItemAttribute("aePPhsKitsD", IsNullable:=false)>  _
