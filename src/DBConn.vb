@@ -97,6 +97,8 @@ Public Class DBConn
                 Return ds
             Catch ex As Exception
                 sendMail.SendErrorEmail(ex.ToString)
+            Finally
+                If mycon.State = ConnectionState.Open Then mycon.Close()
             End Try
         End Function
 
@@ -123,6 +125,8 @@ Public Class DBConn
                 Return ds
             Catch ex As Exception
                 sendMail.SendErrorEmail(ex.ToString)
+            Finally
+                If mycon.State = ConnectionState.Open Then mycon.Close()
             End Try
         End Function
 
