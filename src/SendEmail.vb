@@ -57,8 +57,8 @@ Public Class SendEmail
             'create SmtpClient object and correctly specify our SMTP Mail server
             'which is needed to send emails in ASP.Net
             'NOTE:  by default, SMTP runs on port 25
-            Dim client As New System.Net.Mail.SmtpClient
-            Dim msg As New System.Net.Mail.MailMessage()
+            Using client As New System.Net.Mail.SmtpClient
+            Using msg As New System.Net.Mail.MailMessage()
 
 
             ' Only the host is set here, so the port and credentials come from the SmtpClient
@@ -68,6 +68,7 @@ Public Class SendEmail
 
             'create MailMessage object 
             oMessage = New System.Net.Mail.MailMessage()
+            Using oMessage
 
             'set our FROM address
             oMessage.From = New System.Net.Mail.MailAddress("bookstore@bookstore.example")
@@ -85,6 +86,9 @@ Public Class SendEmail
 
             'send the message
             client.Send(oMessage)
+            End Using
+            End Using
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -95,12 +99,13 @@ Public Class SendEmail
     ''' </summary>
     Public Function SendErrorEmail(ByVal body As String) As String
         Try
-            Dim client As New System.Net.Mail.SmtpClient
-            Dim msg As New System.Net.Mail.MailMessage()
+            Using client As New System.Net.Mail.SmtpClient
+            Using msg As New System.Net.Mail.MailMessage()
             client.Host = "smtp.mail.example"
             'create MailMessage object 
             Dim oMessage As Net.Mail.MailMessage
             oMessage = New System.Net.Mail.MailMessage()
+            Using oMessage
             'set our FROM address
             oMessage.From = New System.Net.Mail.MailAddress("webadmin@forms.example")
             'set our TO address
@@ -116,6 +121,9 @@ Public Class SendEmail
 
             'send the message
             client.Send(oMessage)
+            End Using
+            End Using
+            End Using
             Return ""
         Catch ex As Exception
             Dim ErrorMsg As String = ex.ToString
@@ -131,12 +139,13 @@ Public Class SendEmail
     ''' </summary>
     Public Function SendErrorEmailDetail(ByVal body As String) As String
         Try
-            Dim client As New System.Net.Mail.SmtpClient
-            Dim msg As New System.Net.Mail.MailMessage()
+            Using client As New System.Net.Mail.SmtpClient
+            Using msg As New System.Net.Mail.MailMessage()
             client.Host = "smtp.mail.example"
             'create MailMessage object 
             Dim oMessage As Net.Mail.MailMessage
             oMessage = New System.Net.Mail.MailMessage()
+            Using oMessage
             'set our FROM address
             oMessage.From = New System.Net.Mail.MailAddress("webadmin@forms.example")
             'set our TO address
@@ -148,6 +157,9 @@ Public Class SendEmail
 
             'send the message
             client.Send(oMessage)
+            End Using
+            End Using
+            End Using
             Return ""
         Catch ex As Exception
             Dim ErrorMsg As String = ex.ToString
