@@ -11,11 +11,10 @@ Public Class Email
     Function SendErrorEmail(ByVal body As String) As String
 
         Try
-            Dim client As New SmtpClient
-            Dim doc As New MailMessage
+            Using client As New SmtpClient
+            Using doc As New MailMessage
 
             client.Host = "smtp.mail.example"
-            doc = New MailMessage
             ' setup From and To mail address.
             doc.From = New MailAddress("forms.admin@mail.example")
             doc.To.Add("forms.admin@mail.example")
@@ -25,8 +24,9 @@ Public Class Email
             doc.IsBodyHtml = True
             doc.Body = body
             client.Send(doc)
+            End Using
+            End Using
 
-            client = Nothing
             Return ""
         Catch ex As Exception
             Dim errstr As String = ex.ToString
@@ -71,10 +71,10 @@ Public Class Email
         sb.Append("</BODY></HTML>")
         sb.Append(vbCrLf)
 
-        Dim client As New SmtpClient
-        doc = New MailMessage
+        Using client As New SmtpClient
         client.Host = "smtp.mail.example"
         doc = New MailMessage
+        Using doc
         ' setup From and To mail address.
         doc.From = New MailAddress("forms.admin@mail.example")
         doc.To.Add("forms.admin@mail.example")
@@ -82,5 +82,7 @@ Public Class Email
         doc.IsBodyHtml = True
         doc.Body = sb.ToString
         client.Send(doc)
+        End Using
+        End Using
     End Sub
 End Class
