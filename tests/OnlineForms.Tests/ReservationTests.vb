@@ -1,5 +1,6 @@
 Imports System.Data
 Imports System.Data.Common
+Imports MySqlConnector
 Imports Xunit
 
 ''' <summary>
@@ -112,6 +113,32 @@ Public Class ReservationTests
         For i = 2 To 3
             Assert.Contains("Access denied for user '" & users(i) & "'", WaitForMail(users(i)).Body)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub AReaderThatFailsAfterLoggingInLeavesNoConnectionOpen()
+        ' With no database the login succeeds and the CALL fails; without pooling, Close ends the session on the server.
+        Dim builder As New DbConnectionStringBuilder With {.ConnectionString = Setting("ONLINEFORMS_DB")}
+        builder.Remove("Database")
+        builder("Pooling") = "false"
+        Dim conf As New DBConn.ConfServ()
+
+        Assert.Null(conf.getReservationList(builder.ConnectionString))
+        Assert.Null(conf.getReservationByID(builder.ConnectionString, 1))
+
+        ' This user's sessions with no database, seen from a connection that has one.
+        Dim own As New DbConnectionStringBuilder With {.ConnectionString = Setting("ONLINEFORMS_DB")}
+        own.Remove("Provider")
+        Using counter As New MySqlConnection(own.ConnectionString)
+            counter.Open()
+            Dim count As New MySqlCommand("SELECT COUNT(*) FROM information_schema.PROCESSLIST WHERE USER = @user AND DB IS NULL", counter)
+            count.Parameters.AddWithValue("@user", own("User ID"))
+            Dim until = DateTime.UtcNow.AddSeconds(5)
+            Do While Convert.ToInt32(count.ExecuteScalar()) > 0 AndAlso DateTime.UtcNow < until
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.Equal(0, Convert.ToInt32(count.ExecuteScalar()))
+        End Using
     End Sub
 
 End Class
