@@ -57,7 +57,6 @@ Public Class DBConn
                 Return "0"
 
             Catch ex As Exception
-                Dim errstr As String = ex.ToString
                 ' Closing here releases the connection before the slower mail send; the Finally
                 ' check then skips a second close.
                 myConnection.Close()
@@ -175,7 +174,6 @@ Public Class DBConn
                 Return "0"
 
             Catch ex As Exception
-                Dim errstr As String = ex.ToString
                 myConnection.Close()
                 sendMail.SendErrorEmail(ex.ToString)
                 Return ex.Message

@@ -29,9 +29,6 @@ Public Class Email
 
             Return ""
         Catch ex As Exception
-            Dim errstr As String = ex.ToString
-            Dim myReply As Integer
-            myReply = 3
             Return ""
         End Try
 

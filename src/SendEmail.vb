@@ -58,7 +58,6 @@ Public Class SendEmail
             'which is needed to send emails in ASP.Net
             'NOTE:  by default, SMTP runs on port 25
             Using client As New System.Net.Mail.SmtpClient
-            Using msg As New System.Net.Mail.MailMessage()
 
 
             ' Only the host is set here, so the port and credentials come from the SmtpClient
@@ -88,7 +87,6 @@ Public Class SendEmail
             client.Send(oMessage)
             End Using
             End Using
-            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -100,7 +98,6 @@ Public Class SendEmail
     Public Function SendErrorEmail(ByVal body As String) As String
         Try
             Using client As New System.Net.Mail.SmtpClient
-            Using msg As New System.Net.Mail.MailMessage()
             client.Host = "smtp.mail.example"
             'create MailMessage object 
             Dim oMessage As Net.Mail.MailMessage
@@ -123,11 +120,8 @@ Public Class SendEmail
             client.Send(oMessage)
             End Using
             End Using
-            End Using
             Return ""
         Catch ex As Exception
-            Dim ErrorMsg As String = ex.ToString
-            Dim ErrorCode As Integer = 3
             Return ""
         End Try
 
@@ -140,7 +134,6 @@ Public Class SendEmail
     Public Function SendErrorEmailDetail(ByVal body As String) As String
         Try
             Using client As New System.Net.Mail.SmtpClient
-            Using msg As New System.Net.Mail.MailMessage()
             client.Host = "smtp.mail.example"
             'create MailMessage object 
             Dim oMessage As Net.Mail.MailMessage
@@ -159,11 +152,8 @@ Public Class SendEmail
             client.Send(oMessage)
             End Using
             End Using
-            End Using
             Return ""
         Catch ex As Exception
-            Dim ErrorMsg As String = ex.ToString
-            Dim ErrorCode As Integer = 3
             Return ""
         End Try
 
