@@ -5,7 +5,7 @@ Imports Xunit
 Imports Xunit.Abstractions
 
 ''' <summary>
-''' Jobs Q1-Q6 (OnlineForms.QUADALIN) and F1-F6 (OnlineForms.FServicesPROD): every ...PortTypeClient of a kind in
+''' The fmax references OnlineForms.QUADALIN and OnlineForms.FServicesPROD: every ...PortTypeClient of a kind in
 ''' the reference's namespace, found by reflection, built with a BasicHttpBinding and an EndpointAddress on the fmax
 ''' stand-in, its sync method and its Async twin.
 ''' </summary>
@@ -21,7 +21,7 @@ Public Class FmaxTests
         Me.Output = output
     End Sub
 
-    ' Q1/F1: insert a document of the kind the list holds, then find by an example document holding the inserted
+    ' Insert a document of the kind the list holds, then find by an example document holding the inserted
     ' values gets that document back.
     <Theory, MemberData(NameOf(References))>
     Public Sub FindByDocumentGetsTheInsertedDocumentBack(reference As String)
@@ -38,7 +38,7 @@ Public Class FmaxTests
             End Sub)
     End Sub
 
-    ' Q2/F2: find by key finds the inserted document where its type carries the key's fields (and none where it
+    ' Find by key finds the inserted document where its type carries the key's fields (and none where it
     ' carries none of them); a key nothing was inserted under finds none.
     <Theory, MemberData(NameOf(References))>
     Public Sub FindByKeyFindsTheInsertedDocument(reference As String)
@@ -67,19 +67,16 @@ Public Class FmaxTests
         Output.WriteLine(FoundByKey & " found by key")
     End Sub
 
-    ' Q3/F3
     <Theory, MemberData(NameOf(References))>
     Public Sub InsertReturnsSuccess(reference As String)
         WritersReturnSuccess(reference, Function(name) name.StartsWith("insert"))
     End Sub
 
-    ' Q4/F4
     <Theory, MemberData(NameOf(References))>
     Public Sub UpdateReturnsSuccess(reference As String)
         WritersReturnSuccess(reference, Function(name) name.StartsWith("update"))
     End Sub
 
-    ' Q5/F5
     <Theory, MemberData(NameOf(References))>
     Public Sub TemplateReturnsADocument(reference As String)
         ForEachClient(reference, Function(name) name.StartsWith("template"),
@@ -90,7 +87,7 @@ Public Class FmaxTests
             End Sub)
     End Sub
 
-    ' Q6/F6: the other actions; a list they answer (msProjectExport) holds what another sent (msProjectImport).
+    ' The other actions; a list they answer (msProjectExport) holds what another sent (msProjectImport).
     <Theory, MemberData(NameOf(References))>
     Public Sub OtherActionsAnswer(reference As String)
         Dim sent As New List(Of Object)

@@ -3,7 +3,7 @@ Imports Xunit
 Imports OnlineForms.LiveEntitiesWebService
 Imports OnlineForms.LiveVehiclesWebService
 
-''' <summary>T1–T3: each operation of the entity and vehicle clients, sent to the stand-in service host.</summary>
+''' <summary>Each operation of the entity and vehicle clients, sent to the stand-in service host.</summary>
 Public Class LiveServicesTests
 
     Private Shared Function Entities() As T2_Flex_EntitiesSoapClient
@@ -17,18 +17,18 @@ Public Class LiveServicesTests
     ''' <summary>Two records through the sync form and one through the Async twin: each reply names the operation and the record it kept.</summary>
     Private Shared Async Function AssertKeepsRecords(operation As String, send As Func(Of String, String, String, String, String),
                                                      sendAsync As Func(Of String, String, String, String, Task(Of String))) As Task
-        For way = 1 To 3
+        For record = 1 To 3
             Dim key = Guid.NewGuid().ToString("N")
-            Dim xmldata = "<" & operation & "><Key>" & key & "</Key><Name>Record " & way & "</Name></" & operation & ">"
+            Dim xmldata = "<" & operation & "><Key>" & key & "</Key><Name>Record " & record & "</Name></" & operation & ">"
             Dim user = Setting("ONLINEFORMS_WS_USER"), password = Setting("ONLINEFORMS_WS_PASSWORD")
-            Dim reply = If(way < 3, send(xmldata, "1.0", user, password), Await sendAsync(xmldata, "1.0", user, password))
+            Dim reply = If(record < 3, send(xmldata, "1.0", user, password), Await sendAsync(xmldata, "1.0", user, password))
             Assert.StartsWith("OK " & operation & ": kept " & operation, reply)
-            Assert.Contains("Key=" & key & "; Name=Record " & way, reply)
+            Assert.Contains("Key=" & key & "; Name=Record " & record, reply)
         Next
     End Function
 
     <Fact>
-    Public Async Function T1_EntityOperationsKeepEachRecord() As Task
+    Public Async Function EntityOperationsKeepEachRecord() As Task
         Using client = Entities()
             Await AssertKeepsRecords("InsertUpdateEntity", AddressOf client.InsertUpdateEntity, AddressOf client.InsertUpdateEntityAsync)
             Await AssertKeepsRecords("InsertUpdateAddress", AddressOf client.InsertUpdateAddress, AddressOf client.InsertUpdateAddressAsync)
@@ -39,7 +39,7 @@ Public Class LiveServicesTests
     End Function
 
     <Fact>
-    Public Async Function T2_AccountOperationsKeepEachRecord() As Task
+    Public Async Function AccountOperationsKeepEachRecord() As Task
         Using client = Entities()
             Await AssertKeepsRecords("PayOutAccount", AddressOf client.PayOutAccount, AddressOf client.PayOutAccountAsync)
             Await AssertKeepsRecords("CreditAccount", AddressOf client.CreditAccount, AddressOf client.CreditAccountAsync)
@@ -47,7 +47,7 @@ Public Class LiveServicesTests
     End Function
 
     <Fact>
-    Public Async Function T3_VehicleOperationsKeepEachRecord() As Task
+    Public Async Function VehicleOperationsKeepEachRecord() As Task
         Using client = Vehicles()
             Await AssertKeepsRecords("InsertUpdateVehicle", AddressOf client.InsertUpdateVehicle, AddressOf client.InsertUpdateVehicleAsync)
             Await AssertKeepsRecords("InsertUpdateCustomFlds", AddressOf client.InsertUpdateCustomFlds, AddressOf client.InsertUpdateCustomFldsAsync)
