@@ -3,7 +3,6 @@
 # starts the hosts the tests need (SMTP, MariaDB, the SOAP stand-in), runs the tests, stops what it started.
 set -euo pipefail
 cd "$(dirname "$0")"
-ROOT=$PWD
 
 need=()
 /usr/bin/python3 -c 'import aiosmtpd' 2>/dev/null || need+=(python3-aiosmtpd)

@@ -199,7 +199,7 @@ Public Module FmaxHost
         End If
         Dim response = BodyMember(method.ReturnType)
         op.AnswerName = response.Item1
-        If response.Item3 IsNot Nothing Then op.AnswerItem = response.Item3
+        op.AnswerItem = response.Item3
         Dim faultContract = method.GetCustomAttributes(Of ServiceModel.FaultContractAttribute)().FirstOrDefault()
         If faultContract IsNot Nothing Then
             op.FaultType = faultContract.DetailType
