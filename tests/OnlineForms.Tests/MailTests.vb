@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>M1–M4: each mail job sends through the real class and reads what reached the test SMTP server.</summary>
+''' <summary>Each mail job sends through the real class and reads what reached the test SMTP server.</summary>
 Public Class MailTests
 
     Private Shared Function Marker() As String
@@ -15,7 +15,7 @@ Public Class MailTests
     End Sub
 
     <Fact>
-    Public Sub M1_StudentChargeRequestsArriveAtTheBookstoreOneRowPerField()
+    Public Sub StudentChargeRequestsArriveAtTheBookstoreOneRowPerField()
         Dim first = Marker(), second = Marker()
         Dim sender As New SendEmail()
         sender.SendStudentCharge("Yes", "A&B <x>", "Ann", "Q", first, "1 Elm St", "Springfield", "IL", "62701", "555-0100", "ann@student.example")
@@ -35,7 +35,7 @@ Public Class MailTests
     End Sub
 
     <Fact>
-    Public Sub M2_ErrorReportsReachTheSiteAdminWithTodaysDate()
+    Public Sub ErrorReportsReachTheSiteAdminWithTodaysDate()
         Dim sender As New SendEmail()
         Dim plain = Marker(), detail = Marker()
         Assert.Equal("", sender.SendErrorEmail("<p>" & plain & "</p>"))
@@ -50,7 +50,7 @@ Public Class MailTests
     End Sub
 
     <Fact>
-    Public Sub M3_EmailSendErrorEmailReachesTheFormsAdmin()
+    Public Sub EmailSendErrorEmailReachesTheFormsAdmin()
         Dim text = Marker()
         Assert.Equal("", New Email().SendErrorEmail("<b>" & text & "</b>"))
         Dim mail = WaitForMail(text)
@@ -61,7 +61,7 @@ Public Class MailTests
     End Sub
 
     <Fact>
-    Public Sub M4_ErrorEmailMailsTheServiceErrorTable()
+    Public Sub ErrorEmailMailsTheServiceErrorTable()
         Dim text = Marker()
         Call New Email().ErrorEmail("Leak in " & text, "Pat Doe", "555-0111", "pat@forms.example", "Hall 7", "Room 12", "Timeout 504")
         Dim mail = WaitForMail(text)

@@ -4,7 +4,7 @@ Imports MySqlConnector
 Imports Xunit
 
 ''' <summary>
-''' R1–R4: reservations stored and read back through DBConn.ConfServ, on the test MariaDB through the OleDb
+''' Reservations stored and read back through DBConn.ConfServ, on the test MariaDB through the OleDb
 ''' stand-in. The class fixture inserts two reservations once; the tests read what was stored.
 ''' </summary>
 Public Class ReservationTests
@@ -58,19 +58,19 @@ Public Class ReservationTests
     End Sub
 
     <Fact>
-    Public Sub R1_InsertReservationReturnsZero()
+    Public Sub InsertReservationReturnsZero()
         Assert.Equal({"0", "0"}, stored.Results)
     End Sub
 
     <Fact>
-    Public Sub R2_TheListHoldsBothReservationsFieldByField()
+    Public Sub TheListHoldsBothReservationsFieldByField()
         Dim rows = List()
         AssertFields(stored.First, Assert.Single(rows, Function(r) r("ContactName").Equals(stored.First(0))))
         AssertFields(stored.Second, Assert.Single(rows, Function(r) r("ContactName").Equals(stored.Second(0))))
     End Sub
 
     <Fact>
-    Public Sub R3_ByIDGivesThatReservation()
+    Public Sub ByIDGivesThatReservation()
         Dim id As Integer = List().Single(Function(r) r("ContactName").Equals(stored.Second(0)))("ID")
         Dim ds As DataSet = New DBConn.ConfServ().getReservationByID(Setting("ONLINEFORMS_DB"), id)
         Dim row = Assert.Single(ds.Tables(0).Rows.Cast(Of DataRow)())
@@ -79,7 +79,7 @@ Public Class ReservationTests
     End Sub
 
     <Fact>
-    Public Sub R4_UpdateRewritesEveryField()
+    Public Sub UpdateRewritesEveryField()
         Dim before = Values(Guid.NewGuid().ToString("N")), after = Values(Guid.NewGuid().ToString("N"))
         Assert.Equal("0", Insert(Setting("ONLINEFORMS_DB"), before))
         Dim id As Integer = List().Single(Function(r) r("ContactName").Equals(before(0)))("ID")
