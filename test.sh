@@ -24,8 +24,9 @@ cleanup() {
 trap cleanup EXIT
 wait_port() { for _ in $(seq 1 120); do (echo >/dev/tcp/127.0.0.1/$1) 2>/dev/null && return 0; sleep 0.5; done; echo "port $1 never opened" >&2; return 1; }
 
-# Mail: Debian's aiosmtpd on 127.0.0.1:25 delivers into a Maildir folder the tests read.
-/usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox "$RUN/mailbox" &
+# Mail: Debian's aiosmtpd on 127.0.0.1:25 delivers into a Maildir folder the tests read. Like a mail host, it
+# refuses a message over a size limit (1 MiB here), so a test can see a refused send.
+/usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:25 -s 1048576 -c aiosmtpd.handlers.Mailbox "$RUN/mailbox" &
 pids+=($!)
 export ONLINEFORMS_MAILBOX="$RUN/mailbox"
 wait_port 25

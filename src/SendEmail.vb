@@ -88,6 +88,7 @@ Public Class SendEmail
             End Using
             End Using
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 

@@ -34,6 +34,14 @@ Public Class MailTests
                    "Phone", "555-0199", "Email", "bo@student.example")
     End Sub
 
+    ''' <summary>A request the mail host refuses (here, over its size limit) fails at the caller instead of vanishing.</summary>
+    <Fact>
+    Public Sub AStudentChargeRequestTheMailHostRefusesReachesTheCaller()
+        Dim refused = Assert.Throws(Of System.Net.Mail.SmtpException)(
+            Sub() Call New SendEmail().SendStudentCharge("Yes", "Lee", "Bo", "", Marker(), New String("x"c, 2000000), "Salem", "OR", "97301", "555-0199", "bo@student.example"))
+        Assert.Equal(System.Net.Mail.SmtpStatusCode.ExceededStorageAllocation, refused.StatusCode)
+    End Sub
+
     <Fact>
     Public Sub ErrorReportsReachTheSiteAdminWithTodaysDate()
         Dim sender As New SendEmail()
